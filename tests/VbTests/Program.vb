@@ -1,0 +1,37 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Opens a part's main window the way the part starts: its own My.Application creates the main
+''' form, which the test then shows and drives on the test's thread.
+''' </summary>
+Module Program
+
+    Function OpenMainForm(ByVal formType As Type) As Form
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim app As Object = Activator.CreateInstance(formType.Assembly.GetType(formType.Namespace & ".My.MyApplication"))
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        Dim main As Form = CType(app.GetType().GetProperty("MainForm", flags).GetValue(app), Form)
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Function Find(Of T As Control)(ByVal owner As Control, ByVal name As String) As T
+        Return CType(owner.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Pumps messages until the condition holds, for ten seconds at the most.</summary>
+    Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 10000) As Boolean
+        Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
+        While Not condition()
+            If DateTime.Now > until Then Return False
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        Return True
+    End Function
+End Module
