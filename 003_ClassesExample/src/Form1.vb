@@ -119,6 +119,7 @@ End Class
 
         'custom constructor
         Public Sub New(ByVal myParam As String)
+            myField = myParam
         End Sub
     End Class
 

@@ -24,6 +24,11 @@ Module Program
         Return CType(owner.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>The text a text box shows, its line breaks as vbLf.</summary>
+    Function Shown(ByVal owner As Control, ByVal name As String) As String
+        Return Find(Of TextBox)(owner, name).Text.Replace(vbCrLf, vbLf)
+    End Function
+
     ''' <summary>Pumps messages until the condition holds, for ten seconds at the most.</summary>
     Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 10000) As Boolean
         Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
