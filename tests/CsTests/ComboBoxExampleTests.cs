@@ -16,5 +16,49 @@ namespace CsTests
                 Assert.Equal("2", Find<Label>(form, "Label2").Text);
             }
         }
+
+        [Theory]
+        [InlineData("New Item")]
+        [InlineData("")]
+        public void AddPutsTheTextLastAndSelectsIt(string text)
+        {
+            using (Form form = OpenMainForm(typeof(ComboBoxExample.Form1)))
+            {
+                var combo = Find<ComboBox>(form, "ComboBox1");
+                Find<TextBox>(form, "TextBox1").Text = text;
+                Find<Button>(form, "Button1").PerformClick();
+                Assert.Equal(5, combo.Items.Count);
+                Assert.Equal(text, combo.Items[4]);
+                Assert.Equal(text, Find<Label>(form, "label3").Text);
+                Assert.Equal("4", Find<Label>(form, "Label2").Text);
+            }
+        }
+
+        [Fact]
+        public void StyleButtonsSwitchBetweenEditableAndListOnly()
+        {
+            using (Form form = OpenMainForm(typeof(ComboBoxExample.Form1)))
+            {
+                var combo = Find<ComboBox>(form, "ComboBox1");
+                Find<Button>(form, "Button2").PerformClick();
+                Assert.Equal(ComboBoxStyle.DropDown, combo.DropDownStyle);
+                Find<Button>(form, "Button3").PerformClick();
+                Assert.Equal(ComboBoxStyle.DropDownList, combo.DropDownStyle);
+            }
+        }
+
+        [Fact]
+        public void DeselectClearsTheSelectionAndTheLabels()
+        {
+            using (Form form = OpenMainForm(typeof(ComboBoxExample.Form1)))
+            {
+                var combo = Find<ComboBox>(form, "ComboBox1");
+                combo.SelectedIndex = 1;
+                Find<Button>(form, "Button5").PerformClick();
+                Assert.Equal(-1, combo.SelectedIndex);
+                Assert.Equal("", Find<Label>(form, "label3").Text);
+                Assert.Equal("-1", Find<Label>(form, "Label2").Text);
+            }
+        }
     }
 }

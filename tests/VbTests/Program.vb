@@ -39,4 +39,34 @@ Module Program
         End While
         Return True
     End Function
+    ''' <summary>
+    ''' Answers the next modal window as a person would: once it is open, answer reads it and
+    ''' presses its buttons. One still open ten seconds on is closed, so that no test waits for ever.
+    ''' </summary>
+    Sub WhenModalOpens(ByVal answer As Action(Of Form))
+        Dim until As DateTime = DateTime.Now.AddSeconds(10)
+        Dim answered As Form = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                If answered Is Nothing AndAlso dialog IsNot Nothing Then
+                    answered = dialog
+                    answer(dialog)
+                ElseIf DateTime.Now > until OrElse (answered IsNot Nothing AndAlso dialog Is Nothing) Then
+                    If dialog IsNot Nothing Then dialog.Close()
+                    timer.Dispose()
+                End If
+            End Sub
+        timer.Start()
+    End Sub
+
+    Sub Press(ByVal dialog As Form, ByVal text As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>The text of a message box, which Mono draws itself and keeps in msgbox_text.</summary>
+    Function MessageText(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+    End Function
 End Module
