@@ -38,11 +38,11 @@ Public Class GraphicsExampleTests
     Sub SaveWithoutPictureAsksForCapture()
         Using form As Form = OpenMainForm(GetType(Form1))
             Dim message As String = Nothing
-            WhenModalOpens(Sub(box)
-                               message = MessageText(box)
-                               Press(box, "OK")
-                           End Sub)
-            Find(Of Button)(form, "Button3").PerformClick()
+            AnsweringModals(Sub(box)
+                                message = MessageText(box)
+                                Press(box, "OK")
+                            End Sub,
+                            Sub() Find(Of Button)(form, "Button3").PerformClick())
             Assert.Equal("Press 'Capture' and then save the image.", message)
         End Using
     End Sub
@@ -55,14 +55,14 @@ Public Class GraphicsExampleTests
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".img")
         Using form As Form = OpenMainForm(GetType(Form1))
             Find(Of Button)(form, "Button1").PerformClick()
-            WhenModalOpens(Sub(dialog)
-                               Dim boxes = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
-                               Dim types As ComboBox = boxes.First(Function(c) c.Items.Count = 3)
-                               boxes.First(Function(c) c IsNot types).Text = file
-                               types.SelectedIndex = type - 1
-                               Press(dialog, "Save")
-                           End Sub)
-            Find(Of Button)(form, "Button3").PerformClick()
+            AnsweringModals(Sub(dialog)
+                                Dim boxes = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox))
+                                Dim types As ComboBox = boxes.First(Function(c) c.Items.Count = 3)
+                                boxes.First(Function(c) c IsNot types).Text = file
+                                types.SelectedIndex = type - 1
+                                Press(dialog, "Save")
+                            End Sub,
+                            Sub() Find(Of Button)(form, "Button3").PerformClick())
         End Using
         Dim head() As Byte = IO.File.ReadAllBytes(file).Take(magic.Length).ToArray()
         IO.File.Delete(file)

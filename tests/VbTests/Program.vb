@@ -40,25 +40,28 @@ Module Program
         Return True
     End Function
     ''' <summary>
-    ''' Answers the next modal window as a person would: once it is open, answer reads it and
-    ''' presses its buttons. One still open ten seconds on is closed, so that no test waits for ever.
+    ''' Runs action and answers each modal window that it opens as a person would: answer reads the
+    ''' window and presses its buttons. One still open ten seconds on is closed, so that no test
+    ''' waits for ever.
     ''' </summary>
-    Sub WhenModalOpens(ByVal answer As Action(Of Form))
-        Dim until As DateTime = DateTime.Now.AddSeconds(10)
-        Dim answered As Form = Nothing
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                If answered Is Nothing AndAlso dialog IsNot Nothing Then
-                    answered = dialog
-                    answer(dialog)
-                ElseIf DateTime.Now > until OrElse (answered IsNot Nothing AndAlso dialog Is Nothing) Then
-                    If dialog IsNot Nothing Then dialog.Close()
-                    timer.Dispose()
-                End If
-            End Sub
-        timer.Start()
+    Sub AnsweringModals(ByVal answer As Action(Of Form), ByVal action As Action)
+        Dim answered As New HashSet(Of Form)
+        Dim since As DateTime = DateTime.Now
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                    If dialog Is Nothing Then Return
+                    If answered.Add(dialog) Then
+                        since = DateTime.Now
+                        answer(dialog)
+                    ElseIf DateTime.Now > since.AddSeconds(10) Then
+                        dialog.Close()
+                    End If
+                End Sub
+            timer.Start()
+            action()
+        End Using
     End Sub
 
     Sub Press(ByVal dialog As Form, ByVal text As String)
