@@ -19,6 +19,9 @@ Public Class Form1
         ' Binding the document lets the printer chosen in the dialog apply to Print().
         Me.PrintDialog1.Document = Me.PrintDocument1
         If Me.PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' The preview leaves its own controller on the document, with which Print() would draw
+            ' into the preview again; a standard controller sends the page to the printer.
+            Me.PrintDocument1.PrintController = New StandardPrintController()
             Me.PrintDocument1.Print()
         End If
     End Sub
