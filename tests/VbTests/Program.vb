@@ -39,6 +39,7 @@ Module Program
         End While
         Return True
     End Function
+
     ''' <summary>
     ''' Runs action and answers each modal window that it opens as a person would: answer reads the
     ''' window and presses its buttons. One still open ten seconds on is closed, so that no test
