@@ -38,17 +38,19 @@ Public Class CsvParserTests
     End Sub
 
     <Fact>
-    Sub GoSkipsAMalformedLineAndLoadsTheOthers()
+    Sub GoSkipsInvalidLinesAndLoadsTheOthers()
         Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "sample.csv"),
             "Date,Open,High,Low,Close,Volume" & vbLf &
             "2013-08-19,1.5,2,1,1.75,100" & vbLf &
             "2013-08-20,""1.5""x,2,1,1.75,200" & vbLf &
-            "2013-08-21,1.5,2,1,1.75,300" & vbLf)
+            "2013-08-21,1.5,2,1,1.75" & vbLf &
+            "2013-08-21,1.5,2,1,1.75,300" & vbLf &
+            "2013-08-22,n/a,2,1,1.75,400" & vbLf)
         Dim messages As New List(Of String)
         Using form As Form = Go(folder, messages)
-            Assert.Equal({"Line 3 is not valid. Skipped."}, messages)
+            Assert.Equal({"Line 3 is not valid. Skipped.", "Line 4 is not valid. Skipped.", "Line 6 is not valid. Skipped."}, messages)
             Dim list As ListView = Find(Of ListView)(form, "ListView1")
             Assert.Equal({"100", "300"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(5).Text))
             Assert.Equal(2, CType(Find(Of DataGridView)(form, "DataGridView1").DataSource, DataTable).Rows.Count)
