@@ -83,9 +83,7 @@ Public Class Form1
         TextBox1.AppendText("String: " & ExampleStringVariable & Environment.NewLine)
         TextBox1.AppendText("Char: " & ExampleCharVariable & Environment.NewLine)
         TextBox1.AppendText("Boolean: " & ExampleBooleanVariable & Environment.NewLine)
-        ' X4 writes the byte as hexadecimal padded to four digits, so 255 prints as 00FF rather
-        ' than 255.
-        TextBox1.AppendText("Byte: " & ExampleByteVariable.ToString("X4") & Environment.NewLine)
+        TextBox1.AppendText("Byte: " & ExampleByteVariable & Environment.NewLine)
     End Sub
 
     'Operators

@@ -5,7 +5,7 @@ Imports BasicStructures
 Public Class BasicStructuresTests
 
     <Theory>
-    <InlineData("Button1", "Common data types: " & vbLf & "Integer: 256" & vbLf & "Double: 1024.12" & vbLf & "String: Hello World!" & vbLf & "Char: c" & vbLf & "Boolean: True" & vbLf & "Byte: 00FF" & vbLf)>
+    <InlineData("Button1", "Common data types: " & vbLf & "Integer: 256" & vbLf & "Double: 1024.12" & vbLf & "String: Hello World!" & vbLf & "Char: c" & vbLf & "Boolean: True" & vbLf & "Byte: 255" & vbLf)>
     <InlineData("Button2", "Arithmetic operators: " & vbLf & "+           10+20=30" & vbLf & "-            10-20=-10" & vbLf & "*           10*20=200" & vbLf & "/           10/20=0.5" & vbLf & "Mod     10 Mod 4 = 2" & vbLf & "\           10 \ 3 = 3" & vbLf & vbLf & "Comparison operators " & vbLf & ">         10>20=False" & vbLf & ">=       10>=20=False" & vbLf & "<         10<20=True" & vbLf & "<=       10<=20=True" & vbLf & "=         10=20=False" & vbLf & "<>       10<>20=True" & vbLf & vbLf & "Logical operators: " & vbLf & "And " & vbLf & "Or ")>
     <InlineData("Button3", "Loops: " & vbLf & "For: " & vbLf & "1 2 3 4 5 6 7 8 9 10 " & vbLf & "Do Loop Until: " & vbLf & "1 2 3 4 5 6 7 8 9 10 " & vbLf & "Do While Loop: " & vbLf & "1 2 3 4 5 6 7 8 9 10 " & vbLf & "While End While: " & vbLf & "1 2 3 4 5 6 7 8 9 10 " & vbLf & "For Each: " & vbLf & "1 2 3 4 5 6 7 8 9 10 ")>
     <InlineData("Button4", "Structure type: " & vbLf & "First Name: First Name 1" & vbLf & "Last Name: Last Name 1" & vbLf & "Age: 35" & vbLf)>
