@@ -58,11 +58,12 @@ Public Class Form1
             Color.LightGray, _
             Me.BackColor)
 
-        'Draw the rectangle and then fill it
-        g.DrawRectangle(New Pen(Color.DarkGray), 10, 180, 100, 50)
-        ' Filling after the outline covers its top and left edges. The gradient runs from y 180 to
-        ' 235 but the box ends at 230, so it never fully reaches BackColor.
+        'Fill the rectangle and then draw its outline over it
+        ' The gradient runs from y 180 to 235 but the box ends at 230, so it never fully reaches
+        ' BackColor.
         g.FillRectangle(linearGradiant, 10, 180, 100, 50)
+        g.DrawRectangle(Pens.DarkGray, 10, 180, 100, 50)
+        linearGradiant.Dispose()
 
         'Draw a rectangle with a different linear gradiant
 
@@ -78,6 +79,9 @@ Public Class Form1
         g.FillRectangle(linearGradiant, 125, 180, 100, 50)
 
         'clean up graphics resources.
+        linearGradiant.Dispose()
+        blackPen.Dispose()
+        backGroundBrush.Dispose()
         g.Dispose()
     End Sub
 
@@ -107,7 +111,8 @@ Public Class Form1
         'It must be repeated for each monitor 
         gfx.CopyFromScreen(0, 0, 0, 0, bmp.Size)
 
-        'Set our picturebox to show the new bitmap
+        'Set our picturebox to show the new bitmap, and release the one it showed before
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bmp
         'Dispose graphics
         gfx.Dispose()
