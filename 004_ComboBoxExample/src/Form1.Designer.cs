@@ -1,5 +1,3 @@
-using ComboBoxExample;
-
 namespace ComboBoxExample
 {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]

@@ -1,5 +1,3 @@
-using ComboBoxExample.My;
-
 namespace ComboBoxExample.My
 {
     internal sealed partial class MyProject

@@ -1,5 +1,3 @@
-using ComboBoxExample.My;
-
 namespace ComboBoxExample.My
 {
     [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]

@@ -1,5 +1,3 @@
-using ComboBoxExample.My.Resources;
-
 namespace ComboBoxExample.My.Resources
 {
     [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0")]
