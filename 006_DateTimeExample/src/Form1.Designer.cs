@@ -76,147 +76,147 @@ namespace DateTimeExample
             this.SuspendLayout();
 
             // DateTimePicker3
-            this.DateTimePicker3.Location = new Point(0x199, 0xcf);
+            this.DateTimePicker3.Location = new Point(409, 207);
             this.DateTimePicker3.Name = "DateTimePicker3";
             this.DateTimePicker3.Size = new Size(200, 20);
-            this.DateTimePicker3.TabIndex = 0x23;
+            this.DateTimePicker3.TabIndex = 35;
 
             // Label7
             this.Label7.AutoSize = true;
-            this.Label7.Location = new Point(0x131, 0xd1);
+            this.Label7.Location = new Point(305, 209);
             this.Label7.Name = "Label7";
-            this.Label7.Size = new Size(0x62, 13);
-            this.Label7.TabIndex = 0x22;
+            this.Label7.Size = new Size(98, 13);
+            this.Label7.TabIndex = 34;
             this.Label7.Text = "Compare two dates";
 
             // Button7
-            this.Button7.Location = new Point(15, 0xcc);
+            this.Button7.Location = new Point(15, 204);
             this.Button7.Name = "Button7";
-            this.Button7.Size = new Size(0x4b, 0x17);
-            this.Button7.TabIndex = 0x21;
+            this.Button7.Size = new Size(75, 23);
+            this.Button7.TabIndex = 33;
             this.Button7.Text = "Go";
             this.Button7.UseVisualStyleBackColor = true;
 
             // DateTimePicker2
-            this.DateTimePicker2.Location = new Point(0x63, 0xcf);
+            this.DateTimePicker2.Location = new Point(99, 207);
             this.DateTimePicker2.Name = "DateTimePicker2";
             this.DateTimePicker2.Size = new Size(200, 20);
-            this.DateTimePicker2.TabIndex = 0x20;
-            this.DateTimePicker2.Value = new DateTime(0x7dd, 9, 0x1a, 0, 0, 0, 0);
+            this.DateTimePicker2.TabIndex = 32;
+            this.DateTimePicker2.Value = new DateTime(2013, 9, 26, 0, 0, 0, 0);
 
             // Label6
             this.Label6.AutoSize = true;
-            this.Label6.Location = new Point(0x60, 180);
+            this.Label6.Location = new Point(96, 180);
             this.Label6.Name = "Label6";
-            this.Label6.Size = new Size(0xbd, 13);
-            this.Label6.TabIndex = 0x1f;
+            this.Label6.Size = new Size(189, 13);
+            this.Label6.TabIndex = 31;
             this.Label6.Text = "Days in, Day of Week, Day of year etc";
 
             // Button6
-            this.Button6.Location = new Point(15, 0xaf);
+            this.Button6.Location = new Point(15, 175);
             this.Button6.Name = "Button6";
-            this.Button6.Size = new Size(0x4b, 0x17);
+            this.Button6.Size = new Size(75, 23);
             this.Button6.TabIndex = 30;
             this.Button6.Text = "Go";
             this.Button6.UseVisualStyleBackColor = true;
 
             // TextBox1
-            this.TextBox1.Location = new Point(0x63, 0x92);
+            this.TextBox1.Location = new Point(99, 146);
             this.TextBox1.Name = "TextBox1";
             this.TextBox1.Size = new Size(100, 20);
-            this.TextBox1.TabIndex = 0x1d;
+            this.TextBox1.TabIndex = 29;
             this.TextBox1.Text = "23 Aug 2013";
 
             // Label5
             this.Label5.AutoSize = true;
-            this.Label5.Location = new Point(0xcd, 0x97);
+            this.Label5.Location = new Point(205, 151);
             this.Label5.Name = "Label5";
-            this.Label5.Size = new Size(0x99, 13);
-            this.Label5.TabIndex = 0x1c;
+            this.Label5.Size = new Size(153, 13);
+            this.Label5.TabIndex = 28;
             this.Label5.Text = "Encode DateTime from a string";
 
             // Button5
-            this.Button5.Location = new Point(15, 0x92);
+            this.Button5.Location = new Point(15, 146);
             this.Button5.Name = "Button5";
-            this.Button5.Size = new Size(0x4b, 0x17);
-            this.Button5.TabIndex = 0x1b;
+            this.Button5.Size = new Size(75, 23);
+            this.Button5.TabIndex = 27;
             this.Button5.Text = "Go";
             this.Button5.UseVisualStyleBackColor = true;
 
             // Label4
             this.Label4.AutoSize = true;
-            this.Label4.Location = new Point(0x60, 0x7a);
+            this.Label4.Location = new Point(96, 122);
             this.Label4.Name = "Label4";
-            this.Label4.Size = new Size(0x25, 13);
-            this.Label4.TabIndex = 0x1a;
+            this.Label4.Size = new Size(37, 13);
+            this.Label4.TabIndex = 26;
             this.Label4.Text = "Today";
 
             // Button4
-            this.Button4.Location = new Point(15, 0x75);
+            this.Button4.Location = new Point(15, 117);
             this.Button4.Name = "Button4";
-            this.Button4.Size = new Size(0x4b, 0x17);
-            this.Button4.TabIndex = 0x19;
+            this.Button4.Size = new Size(75, 23);
+            this.Button4.TabIndex = 25;
             this.Button4.Text = "Go";
             this.Button4.UseVisualStyleBackColor = true;
 
             // Label3
             this.Label3.AutoSize = true;
-            this.Label3.Location = new Point(0x60, 0x5d);
+            this.Label3.Location = new Point(96, 93);
             this.Label3.Name = "Label3";
-            this.Label3.Size = new Size(0x1d, 13);
-            this.Label3.TabIndex = 0x18;
+            this.Label3.Size = new Size(29, 13);
+            this.Label3.TabIndex = 24;
             this.Label3.Text = "Now";
 
             // Button3
-            this.Button3.Location = new Point(15, 0x58);
+            this.Button3.Location = new Point(15, 88);
             this.Button3.Name = "Button3";
-            this.Button3.Size = new Size(0x4b, 0x17);
-            this.Button3.TabIndex = 0x17;
+            this.Button3.Size = new Size(75, 23);
+            this.Button3.TabIndex = 23;
             this.Button3.Text = "Go";
             this.Button3.UseVisualStyleBackColor = true;
 
             // Label2
             this.Label2.AutoSize = true;
-            this.Label2.Location = new Point(0x60, 0x40);
+            this.Label2.Location = new Point(96, 64);
             this.Label2.Name = "Label2";
-            this.Label2.Size = new Size(0x67, 13);
-            this.Label2.TabIndex = 0x16;
+            this.Label2.Size = new Size(103, 13);
+            this.Label2.TabIndex = 22;
             this.Label2.Text = "Custom date formats";
 
             // Button2
-            this.Button2.Location = new Point(15, 0x3b);
+            this.Button2.Location = new Point(15, 59);
             this.Button2.Name = "Button2";
-            this.Button2.Size = new Size(0x4b, 0x17);
-            this.Button2.TabIndex = 0x15;
+            this.Button2.Size = new Size(75, 23);
+            this.Button2.TabIndex = 21;
             this.Button2.Text = "Go";
             this.Button2.UseVisualStyleBackColor = true;
 
             // Label1
             this.Label1.AutoSize = true;
-            this.Label1.Location = new Point(0x131, 0x23);
+            this.Label1.Location = new Point(305, 35);
             this.Label1.Name = "Label1";
-            this.Label1.Size = new Size(0x95, 13);
-            this.Label1.TabIndex = 0x14;
+            this.Label1.Size = new Size(149, 13);
+            this.Label1.TabIndex = 20;
             this.Label1.Text = "Display DateTimePicker value";
 
             // Button1
             this.Button1.Location = new Point(15, 30);
             this.Button1.Name = "Button1";
-            this.Button1.Size = new Size(0x4b, 0x17);
-            this.Button1.TabIndex = 0x13;
+            this.Button1.Size = new Size(75, 23);
+            this.Button1.TabIndex = 19;
             this.Button1.Text = "Go";
             this.Button1.UseVisualStyleBackColor = true;
 
             // DateTimePicker1
-            this.DateTimePicker1.Location = new Point(0x63, 0x21);
+            this.DateTimePicker1.Location = new Point(99, 33);
             this.DateTimePicker1.Name = "DateTimePicker1";
             this.DateTimePicker1.Size = new Size(200, 20);
-            this.DateTimePicker1.TabIndex = 0x12;
+            this.DateTimePicker1.TabIndex = 18;
 
             // Form1
             this.AutoScaleDimensions = new SizeF(6f, 13f);
             this.AutoScaleMode = AutoScaleMode.Font;
-            this.ClientSize = new Size(0x271, 0x100);
+            this.ClientSize = new Size(625, 256);
             this.Controls.Add(this.DateTimePicker3);
             this.Controls.Add(this.Label7);
             this.Controls.Add(this.Button7);
