@@ -1,7 +1,6 @@
 namespace DateTimeExample
 {
     using Microsoft.VisualBasic;
-    using Microsoft.VisualBasic.CompilerServices;
     using System;
 
     public partial class Form1
@@ -43,9 +42,9 @@ namespace DateTimeExample
         {
             DateTime now = DateAndTime.Now;
             // DayOfWeek is cast to int, so Sunday shows as 0 and Saturday as 6.
-            this.Label6.Text = "There are " + Conversions.ToString(DateTime.DaysInMonth(now.Year, now.Month)) +
-                               " days in a current month, Today is " + Conversions.ToString((int)now.DayOfWeek) +
-                               ". and this is the " + Conversions.ToString(now.DayOfYear) + ". day of the year.";
+            this.Label6.Text = "There are " + DateTime.DaysInMonth(now.Year, now.Month) +
+                               " days in a current month, Today is " + (int)now.DayOfWeek +
+                               ". and this is the " + now.DayOfYear + ". day of the year.";
         }
 
         private void Button7_Click(object sender, EventArgs e)
