@@ -56,7 +56,7 @@ Public Partial Class Form1
                                     + Environment.NewLine)
                 textBox1.AppendText(freader.ReadInt32().ToString() _
                                     + Environment.NewLine)
-                textBox1.AppendText(freader.ReadString().ToString() _
+                textBox1.AppendText(freader.ReadString() _
                                     + Environment.NewLine)
                 textBox1.AppendText(freader.ReadChar().ToString())
             End Using
